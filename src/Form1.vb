@@ -105,6 +105,7 @@ Public Class Form1
 
 
         Next j     '時間の更新（時間を実際の表示速度に見合う適当な値にすればよい）
+        g.Dispose()
 
     End Sub
 
