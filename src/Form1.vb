@@ -30,9 +30,9 @@ Public Class Form1
 
         ' 600 is the string length in pixels, from x = 50 to 650, so wavelength = 2L/n. The box
         ' holds n to 1–10, giving 1200 px for n = 1 and 120 px for n = 10.
-        Dim wavelength As Double = CDbl(2 * 600 / n)  '波長（２L／ｎ）
+        Dim wavelength As Double = 2 * 600 / n  '波長（２L／ｎ）
         ' With a period q = 50, w = 2π/50 ≈ 0.126 rad per time step.
-        Dim w As Double = CDbl((2 * Math.PI) / q)     '角周波数（２π／周期)（ Frequency = 1／Period )
+        Dim w As Double = (2 * Math.PI) / q     '角周波数（２π／周期)（ Frequency = 1／Period )
         k = (2 * Math.PI) / wavelength                '波数（２π／波長）
         Dim j As Double
 
