@@ -21,18 +21,18 @@ Public Class Form1
 
         Dim g As Graphics = CreateGraphics()
         g.Clear(White)
-        Dim i As Integer, q As Double
-        Dim L As Integer, k As Double, n As Integer
+        Dim i As Integer, period As Double
+        Dim amplitude As Integer, k As Double, n As Integer
 
-        L = 40
-        q = 50
+        amplitude = 40
+        period = 50
         n = CInt(Val(NumericValueBox.Text))  'ニュウリョクした値の取得
 
         ' 600 is the string length in pixels, from x = 50 to 650, so wavelength = 2L/n. The box
         ' holds n to 1–10, giving 1200 px for n = 1 and 120 px for n = 10.
         Dim wavelength As Double = 2 * 600 / n  '波長（２L／ｎ）
-        ' With a period q = 50, w = 2π/50 ≈ 0.126 rad per time step.
-        Dim w As Double = (2 * Math.PI) / q     '角周波数（２π／周期)（ Frequency = 1／Period )
+        ' With a period of 50, w = 2π/50 ≈ 0.126 rad per time step.
+        Dim w As Double = (2 * Math.PI) / period '角周波数（２π／周期)（ Frequency = 1／Period )
         k = (2 * Math.PI) / wavelength                '波数（２π／波長）
         Dim j As Double
 
@@ -49,19 +49,19 @@ Public Class Form1
 
             Dim xp As Integer = 50                              '波の先端のＸ座標
             Dim uy As Double                                    'y= f(x,t)
-            Dim yp As Integer = CInt(150 - L * Math.Sin(w * j))    '波の先端のＹ座標（入射波の状況）
+            Dim yp As Integer = CInt(150 - amplitude * Math.Sin(w * j)) '波の先端のＹ座標（入射波の状況）
             Dim uy2 As Double                                   'y= f(x,t)
-            Dim yp2 As Integer = CInt(150 - L * Math.Sin(w * j + Math.PI))    '波の先端のＹ座標（反射波の状況）
+            Dim yp2 As Integer = CInt(150 - amplitude * Math.Sin(w * j + Math.PI)) '波の先端のＹ座標（反射波の状況）
 
             Dim uy3 As Double                                   'y= f(x,t)
-            Dim yp3 As Integer = CInt(150 - L * Math.Sin(w * j) - L * Math.Sin(w * j + Math.PI)) '波の先端のＹ座標（定常波の状況）
+            Dim yp3 As Integer = CInt(150 - amplitude * Math.Sin(w * j) - amplitude * Math.Sin(w * j + Math.PI)) '波の先端のＹ座標（定常波の状況）
             Dim i2 As Integer
             For i = 0 To 600 Step 5
                 i2 = 50 + i
-                uy = L * Math.Sin(w * j - k * i)          '入射波のｙ値
+                uy = amplitude * Math.Sin(w * j - k * i)  '入射波のｙ値
                 ' Adding π makes the reflected wave cancel the incident one at i = 0, so the left
                 ' end stays a node. Because k·600 = nπ, the sum is also zero at i = 600.
-                uy2 = L * Math.Sin(w * j + k * i + Math.PI)   '反射波のｙ値
+                uy2 = amplitude * Math.Sin(w * j + k * i + Math.PI) '反射波のｙ値
                 uy3 = uy + uy2                            '定常波のｙ値
                 '入射波・反射波
                 Dim y As Integer = CInt(150 - uy)     '入射波の描画点
@@ -80,14 +80,14 @@ Public Class Form1
 
             ' This starting point matches i = 600, so the backward pass begins on the curve.
             xp = 650                                                                   '波の先端位置
-            yp = CInt(150 - L * Math.Sin(w * j - k * 600))                             '入射波の先端の高さ
-            yp2 = CInt(150 - L * Math.Sin(w * j + k * 600 + Math.PI))                  '反射波の先端の高さ
-            yp3 = CInt(150 - L * Math.Sin(w * j - k * 600) - L * Math.Sin(w * j _
+            yp = CInt(150 - amplitude * Math.Sin(w * j - k * 600))                     '入射波の先端の高さ
+            yp2 = CInt(150 - amplitude * Math.Sin(w * j + k * 600 + Math.PI))          '反射波の先端の高さ
+            yp3 = CInt(150 - amplitude * Math.Sin(w * j - k * 600) - amplitude * Math.Sin(w * j _
                                                    + k * 600 + Math.PI))               '定常波の先端の高さ
             For i = 600 To 0 Step -5
                 i2 = 50 + i                               '描画点のＸ座標
-                uy = L * Math.Sin(w * j - k * i)          '入射波のｙ値
-                uy2 = L * Math.Sin(w * j + k * i + Math.PI)   '反射波のｙ値
+                uy = amplitude * Math.Sin(w * j - k * i)  '入射波のｙ値
+                uy2 = amplitude * Math.Sin(w * j + k * i + Math.PI) '反射波のｙ値
                 uy3 = uy2 + uy                            '定常波のｙ値
                 '入射波・反射波
                 Dim y As Integer = CInt(150 - uy)     '入射波の描画点
